@@ -409,6 +409,7 @@ Partial Class Form1
         Me.Controls.Add(Me.MenuStrip1)
         Me.Font = New System.Drawing.Font("굴림", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "Form1"
         Me.Text = "마계(마진계산기) V2.0 2020.9.9"
