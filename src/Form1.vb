@@ -3,7 +3,7 @@ Public Class Form1
     Dim tempDeliveryFee As Integer '계산할때 쓰이는 임시 배송비 
 
     ''' <summary>
-    ''' Only these five inputs are written back on close.
+    ''' Every input but the purchase price is written back on close.
     ''' </summary>
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         '마지막 상태를 기억함
@@ -12,6 +12,9 @@ Public Class Form1
         My.Settings.SellPrice = txtSellPrice.Text
         My.Settings.DeliveryCustomer = txtDeliveryCustomer.Text
         My.Settings.RadioButton_Seller = RadioButton_Seller.Checked
+        My.Settings.BoxFee = txtBoxFee.Text
+        My.Settings.chkWindowForm = chkWindowForm.Checked
+        My.Settings.chkCoupangStart = chkStartCoupang.Checked
     End Sub
 
     Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown

@@ -11,9 +11,13 @@ Public Class Form1Tests
 
     Public Sub New()
         ' Every test starts from the default settings, whatever an earlier Form1 wrote back.
-        GetType(WindowsApplication1.Form1).Assembly.GetType("WindowsApplication1.My.MySettings").GetProperty("Default").GetValue(Nothing).Reset()
+        Settings.Reset()
         form.Show()
     End Sub
+
+    Private Shared Function Settings() As Configuration.ApplicationSettingsBase
+        Return GetType(WindowsApplication1.Form1).Assembly.GetType("WindowsApplication1.My.MySettings").GetProperty("Default").GetValue(Nothing)
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
@@ -84,7 +88,13 @@ Public Class Form1Tests
         Find(Of TextBox)("txtDeliverySeller").Text = "2000"
         Find(Of TextBox)("txtDeliveryCustomer").Text = "3000"
         Find(Of RadioButton)("RadioButton_Customer").Checked = True
+        Find(Of TextBox)("txtBoxFee").Text = "500"
+        Find(Of CheckBox)("chkWindowForm").Checked = True
+        Find(Of CheckBox)("chkStartCoupang").Checked = True
         form.Close()
+        ' The next Form1 would open the start-up pages, which Mono refuses: the setting is read here.
+        Assert.True(CBool(Settings("chkCoupangStart")))
+        Settings("chkCoupangStart") = False
 
         Using nextForm As New WindowsApplication1.Form1()
             nextForm.Show()
@@ -93,6 +103,8 @@ Public Class Form1Tests
             Assert.Equal("2000", Find(Of TextBox)("txtDeliverySeller", nextForm).Text)
             Assert.Equal("3000", Find(Of TextBox)("txtDeliveryCustomer", nextForm).Text)
             Assert.True(Find(Of RadioButton)("RadioButton_Customer", nextForm).Checked)
+            Assert.Equal("500", Find(Of TextBox)("txtBoxFee", nextForm).Text)
+            Assert.True(nextForm.TopMost)
         End Using
     End Sub
 
