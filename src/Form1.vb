@@ -123,7 +123,6 @@ Public Class Form1
 
         ' sales price changed
         Dim tempNetIncomeAmount As Integer
-        Dim tempPrice As Integer
         Dim i As Integer
         ' The row and column counts are set here because Load calls this method before it sizes
         ' the grid. Rows(i - 1) needs all 12 rows to exist.
@@ -146,15 +145,7 @@ Public Class Form1
         End If
         ' The box fee is always subtracted, whichever shipping mode is set. For example, 8760 −
         ' 200 = 8560.
-        tempNetIncomeAmount = tempNetIncomeAmount - Val(txtBoxFee.Text)
-
-        tempPrice = tempNetIncomeAmount ' 순수입액
-
-        Dim valueTempPrice As Decimal = tempPrice
-        Dim roundedValueTempPrice As Decimal = Math.Round(valueTempPrice, 0)
-        Dim TempPrice1 As Integer = Convert.ToInt32(roundedValueTempPrice)
-
-        Dim tempNetIncomeAmountRound As String = Format(TempPrice1, "##,###")
+        tempNetIncomeAmount = tempNetIncomeAmount - Val(txtBoxFee.Text) ' 순수입액
 
         Dim tempSingleSellPrice As Integer
         Dim tempNetNomarginProfitAmount As Integer
@@ -169,7 +160,7 @@ Public Class Form1
                 DataGridView1.Rows(i - 1).Cells(0).Value = i.ToString & "개 묶음상품"
                 ' The highest per-item purchase price that still breaks even in a bundle of i. For
                 ' example, 8560 / 2 = 4280. The "##,###" format shows zero as an empty cell.
-                DataGridView1.Rows(i - 1).Cells(1).Value = Format(TempPrice1 / i, "##,###")
+                DataGridView1.Rows(i - 1).Cells(1).Value = Format(tempNetIncomeAmount / i, "##,###")
                 tempSingleSellPrice = Val(txtSellPrice.Text)
                 DataGridView1.Rows(i - 1).Cells(2).Value = Format(tempSingleSellPrice, "##,###")
                 ' Profit for a bundle of i items. For example, 8560 − 10000 × 1 = −1440.
