@@ -105,11 +105,11 @@ Public Class Form1
     ''' </summary>
     Private Sub txtSellPrice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSellPrice.KeyPress
 
-        If e.KeyChar = Convert.ToChar(112) Then 'p
+        If e.KeyChar = "p"c Then
             RadioButton_Customer.Checked = True
         End If
 
-        If e.KeyChar = Convert.ToChar(113) Then 'q
+        If e.KeyChar = "q"c Then
             RadioButton_Customer.Checked = True
         End If
 
