@@ -49,11 +49,11 @@ Partial Class Form1
         Me.chkStartCoupang = New System.Windows.Forms.CheckBox()
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.쿠팡ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.쇼핑몰바로가기ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Go_Coupang = New System.Windows.Forms.ToolStripMenuItem()
         Me.Go_Smartstore = New System.Windows.Forms.ToolStripMenuItem()
         Me.Go_11st = New System.Windows.Forms.ToolStripMenuItem()
-        Me.스마트스토어ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.판매자센터바로가기ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.쿠팡판매자센터ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.스마트스토어판매자센터ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.번가ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -324,19 +324,19 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.쿠팡ToolStripMenuItem, Me.스마트스토어ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.쇼핑몰바로가기ToolStripMenuItem, Me.판매자센터바로가기ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(606, 24)
         Me.MenuStrip1.TabIndex = 29
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        '쿠팡ToolStripMenuItem
+        '쇼핑몰바로가기ToolStripMenuItem
         '
-        Me.쿠팡ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Go_Coupang, Me.Go_Smartstore, Me.Go_11st})
-        Me.쿠팡ToolStripMenuItem.Name = "쿠팡ToolStripMenuItem"
-        Me.쿠팡ToolStripMenuItem.Size = New System.Drawing.Size(103, 20)
-        Me.쿠팡ToolStripMenuItem.Text = "쇼핑몰바로가기"
+        Me.쇼핑몰바로가기ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Go_Coupang, Me.Go_Smartstore, Me.Go_11st})
+        Me.쇼핑몰바로가기ToolStripMenuItem.Name = "쇼핑몰바로가기ToolStripMenuItem"
+        Me.쇼핑몰바로가기ToolStripMenuItem.Size = New System.Drawing.Size(103, 20)
+        Me.쇼핑몰바로가기ToolStripMenuItem.Text = "쇼핑몰바로가기"
         '
         'Go_Coupang
         '
@@ -356,12 +356,12 @@ Partial Class Form1
         Me.Go_11st.Size = New System.Drawing.Size(146, 22)
         Me.Go_11st.Text = "11번가"
         '
-        '스마트스토어ToolStripMenuItem
+        '판매자센터바로가기ToolStripMenuItem
         '
-        Me.스마트스토어ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.쿠팡판매자센터ToolStripMenuItem, Me.스마트스토어판매자센터ToolStripMenuItem, Me.번가ToolStripMenuItem})
-        Me.스마트스토어ToolStripMenuItem.Name = "스마트스토어ToolStripMenuItem"
-        Me.스마트스토어ToolStripMenuItem.Size = New System.Drawing.Size(127, 20)
-        Me.스마트스토어ToolStripMenuItem.Text = "판매자센터바로가기"
+        Me.판매자센터바로가기ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.쿠팡판매자센터ToolStripMenuItem, Me.스마트스토어판매자센터ToolStripMenuItem, Me.번가ToolStripMenuItem})
+        Me.판매자센터바로가기ToolStripMenuItem.Name = "판매자센터바로가기ToolStripMenuItem"
+        Me.판매자센터바로가기ToolStripMenuItem.Size = New System.Drawing.Size(127, 20)
+        Me.판매자센터바로가기ToolStripMenuItem.Text = "판매자센터바로가기"
         '
         '쿠팡판매자센터ToolStripMenuItem
         '
@@ -452,10 +452,10 @@ Partial Class Form1
     Friend WithEvents chkStartCoupang As System.Windows.Forms.CheckBox
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents 쿠팡ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 쇼핑몰바로가기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Go_Coupang As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Go_Smartstore As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 스마트스토어ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 판매자센터바로가기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 쿠팡판매자센터ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 스마트스토어판매자센터ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 번가ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
